@@ -10,6 +10,20 @@ namespace GardeRa
 		/// </summary>
 		private global::System.ComponentModel.IContainer components;
 
+		public Form1()
+		{
+			InitializeComponent();
+		}
+
+		protected override void Dispose(bool disposing)
+		{
+			if (disposing && components != null)
+			{
+				components.Dispose();
+			}
+			base.Dispose(disposing);
+		}
+
 		internal virtual global::System.Windows.Forms.Panel Panel15
 		{
 			get { return _Panel15; }
@@ -2990,5 +3004,9 @@ namespace GardeRa
 		/// It starts false, as every bool field does, until other code sets it.
 		/// </summary>
 		private bool ConnectionSim;
+
+		private void Timer1_Tick(object sender, global::System.EventArgs e)
+		{
+		}
 	}
 }
