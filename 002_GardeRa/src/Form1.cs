@@ -13,6 +13,57 @@ namespace GardeRa
 		public Form1()
 		{
 			InitializeComponent();
+			// The position pictures of each switch (L, C, R, W) and joystick (L, C, R, U, D),
+			// station by station: IC, SB12, SB34, PS12, LC.
+			PositionSets = new global::System.Windows.Forms.PictureBox[][]
+			{
+				new[] { swIC_L, swIC_C, swIC_R }, new[] { swSIC_L, swSIC_C, swSIC_R }, new[] { swLIC_L, swLIC_R },
+				new[] { swCycIC_L, swCycIC_R }, new[] { JoyIC_L, JoyIC_C, JoyIC_R },
+				new[] { swSB12_L, swSB12_C, swSB12_R, swSB12_W }, new[] { swCycSB12_L, swCycSB12_R },
+				new[] { JoySB12_L, JoySB12_C, JoySB12_R, JoySB12_U, JoySB12_D },
+				new[] { swSB34_L, swSB34_C, swSB34_R, swSB34_W }, new[] { swCycSB34_L, swCycSB34_R },
+				new[] { JoySB34_L, JoySB34_C, JoySB34_R, JoySB34_U, JoySB34_D },
+				new[] { swPS12_L, swPS12_C, swPS12_R, swPS12_W }, new[] { swCycPS12_L, swCycPS12_R },
+				new[] { JoyPS12_L, JoyPS12_C, JoyPS12_R, JoyPS12_U, JoyPS12_D },
+				new[] { swLC_L, swLC_C, swLC_R }, new[] { swCycLC_L, swCycLC_R }, new[] { JoyLC_L, JoyLC_C, JoyLC_R }
+			};
+			global::System.Collections.Generic.List<global::System.Windows.Forms.Control> inputs = new global::System.Collections.Generic.List<global::System.Windows.Forms.Control> { ESD, Reset, TestLamp };
+			foreach (global::System.Windows.Forms.PictureBox[] set in PositionSets)
+			{
+				inputs.AddRange(set);
+				bool joystick = set[0].Name.StartsWith("Joy");
+				foreach (global::System.Windows.Forms.PictureBox picture in set)
+				{
+					if (joystick)
+					{
+						picture.MouseDown += Joystick_MouseDown;
+						picture.MouseUp += Joystick_MouseUp;
+					}
+					else
+					{
+						picture.Click += Switch_Click;
+					}
+				}
+				if (!joystick)
+				{
+					ShowPosition(set, 0);
+				}
+			}
+			inputs.AddRange(new global::System.Windows.Forms.Control[]
+			{
+				SB12_home, SB12_start, SB12_stop, SB34_home, SB34_start, SB34_stop, PS12_home, PS12_start, PS12_stop,
+				P0, P1, P2, P3, P4, P5, P6, P7, P8, P9, P10, P11, P12, P13, P14, P15, P16, P16A, P17, P18, P19, P20,
+				P21, P22, P23, P25, P26, P27, P29, P30, P52, P53, P54, P55, P56, P63, P64
+			});
+			Inputs = inputs.ToArray();
+			foreach (global::System.Windows.Forms.Control control in Inputs)
+			{
+				if (control is global::System.Windows.Forms.Button)
+				{
+					control.MouseDown += PushButton_MouseDown;
+					control.MouseUp += PushButton_MouseUp;
+				}
+			}
 		}
 
 		protected override void Dispose(bool disposing)
@@ -3005,8 +3056,97 @@ namespace GardeRa
 		/// </summary>
 		private bool ConnectionSim;
 
+		private global::System.Windows.Forms.PictureBox[][] PositionSets;
+		/// <summary>
+		/// The operator states in input order: entry n is input byte n / 8, bit n % 8, from I0.0.
+		/// </summary>
+		private global::System.Windows.Forms.Control[] Inputs;
+		private readonly global::System.Collections.Generic.HashSet<object> PressedButtons = new global::System.Collections.Generic.HashSet<object>();
+
 		private void Timer1_Tick(object sender, global::System.EventArgs e)
 		{
+			if (!ConnectionSim)
+			{
+				S7ProSim = new global::S7PROSIMLib.S7ProSim();
+				S7ProSim.Connect();
+				ConnectionSim = true;
+			}
+			for (int n = 0; n < Inputs.Length; n += 8)
+			{
+				byte value = 0;
+				for (int bit = 0; bit < 8 && n + bit < Inputs.Length; bit++)
+				{
+					value = IsOn(Inputs[n + bit]) ? global::NoDaveVBNet.Module1.SetBit(value, (byte)bit) : global::NoDaveVBNet.Module1.ClearBit(value, (byte)bit);
+				}
+				object data = value;
+				S7ProSim.WriteInputPoint(n / 8, 0, ref data);
+			}
+			object output = null;
+			S7ProSim.ReadOutputPoint(0, 0, global::S7PROSIMLib.PointDataTypeConstants.S7_Byte, ref output);
+			// Q0.0 is the system fault lamp and Q0.1 the heating lamp: the On picture shows while the bit is set.
+			ShowPosition(new[] { LampFaultOff, LampFaultOn }, global::NoDaveVBNet.Module1.IsBitSet(global::System.Convert.ToByte(output), 0) ? 1 : 0);
+			ShowPosition(new[] { LampHeatingOff, LampHeatingOn }, global::NoDaveVBNet.Module1.IsBitSet(global::System.Convert.ToByte(output), 1) ? 1 : 0);
+		}
+
+		private bool IsOn(global::System.Windows.Forms.Control control)
+		{
+			global::System.Windows.Forms.CheckBox box = control as global::System.Windows.Forms.CheckBox;
+			if (box != null)
+			{
+				return box.Checked;
+			}
+			return control is global::System.Windows.Forms.Button ? PressedButtons.Contains(control) : control.Visible;
+		}
+
+		/// <summary>
+		/// Shows the picture at the given position of a set and hides the others.
+		/// </summary>
+		private static void ShowPosition(global::System.Windows.Forms.PictureBox[] set, int position)
+		{
+			for (int i = 0; i < set.Length; i++)
+			{
+				set[i].Visible = i == position;
+			}
+		}
+
+		private global::System.Windows.Forms.PictureBox[] SetOf(object picture)
+		{
+			return global::System.Array.Find(PositionSets, set => global::System.Array.IndexOf(set, picture) >= 0);
+		}
+
+		private void Switch_Click(object sender, global::System.EventArgs e)
+		{
+			global::System.Windows.Forms.PictureBox[] set = SetOf(sender);
+			ShowPosition(set, (global::System.Array.IndexOf(set, sender) + 1) % set.Length);
+		}
+
+		private void Joystick_MouseDown(object sender, global::System.Windows.Forms.MouseEventArgs e)
+		{
+			global::System.Windows.Forms.PictureBox[] set = SetOf(sender);
+			int dx = e.X - set[1].Width / 2;
+			int dy = e.Y - set[1].Height / 2;
+			// The larger offset from the centre decides; U and D count only where the station has them.
+			bool vertical = set.Length > 3 && global::System.Math.Abs(dy) > global::System.Math.Abs(dx);
+			Li = !vertical && dx < 0;
+			Ri = !vertical && dx > 0;
+			Up = vertical && dy < 0;
+			Dw = vertical && dy > 0;
+			ShowPosition(set, Li ? 0 : Ri ? 2 : Up ? 3 : Dw ? 4 : 1);
+		}
+
+		private void Joystick_MouseUp(object sender, global::System.Windows.Forms.MouseEventArgs e)
+		{
+			ShowPosition(SetOf(sender), 1);
+		}
+
+		private void PushButton_MouseDown(object sender, global::System.Windows.Forms.MouseEventArgs e)
+		{
+			PressedButtons.Add(sender);
+		}
+
+		private void PushButton_MouseUp(object sender, global::System.Windows.Forms.MouseEventArgs e)
+		{
+			PressedButtons.Remove(sender);
 		}
 	}
 }
