@@ -3083,9 +3083,10 @@ namespace GardeRa
 			}
 			object output = null;
 			S7ProSim.ReadOutputPoint(0, 0, global::S7PROSIMLib.PointDataTypeConstants.S7_Byte, ref output);
+			byte lamps = global::System.Convert.ToByte(output);
 			// Q0.0 is the system fault lamp and Q0.1 the heating lamp: the On picture shows while the bit is set.
-			ShowPosition(new[] { LampFaultOff, LampFaultOn }, global::NoDaveVBNet.Module1.IsBitSet(global::System.Convert.ToByte(output), 0) ? 1 : 0);
-			ShowPosition(new[] { LampHeatingOff, LampHeatingOn }, global::NoDaveVBNet.Module1.IsBitSet(global::System.Convert.ToByte(output), 1) ? 1 : 0);
+			ShowPosition(new[] { LampFaultOff, LampFaultOn }, global::NoDaveVBNet.Module1.IsBitSet(lamps, 0) ? 1 : 0);
+			ShowPosition(new[] { LampHeatingOff, LampHeatingOn }, global::NoDaveVBNet.Module1.IsBitSet(lamps, 1) ? 1 : 0);
 		}
 
 		private bool IsOn(global::System.Windows.Forms.Control control)
