@@ -227,9 +227,9 @@ namespace GardeRa
 			this.swPS12_C = new global::System.Windows.Forms.PictureBox();
 			this.swCycPS12_L = new global::System.Windows.Forms.PictureBox();
 			this.swPS12_R = new global::System.Windows.Forms.PictureBox();
-			this.BLswCycPS1 = new global::System.Windows.Forms.Label();
+			this.BLswCycPS12 = new global::System.Windows.Forms.Label();
 			this.BUJoyPS12 = new global::System.Windows.Forms.Label();
-			this.BRswCycPS1 = new global::System.Windows.Forms.Label();
+			this.BRswCycPS12 = new global::System.Windows.Forms.Label();
 			this.BLJoyPS12 = new global::System.Windows.Forms.Label();
 			this.PS12_stop = new global::System.Windows.Forms.Button();
 			this.BDJoyPS12 = new global::System.Windows.Forms.Label();
@@ -2540,9 +2540,9 @@ namespace GardeRa
 			this.Panel21.Controls.Add(this.swPS12_C);
 			this.Panel21.Controls.Add(this.swCycPS12_L);
 			this.Panel21.Controls.Add(this.swPS12_R);
-			this.Panel21.Controls.Add(this.BLswCycPS1);
+			this.Panel21.Controls.Add(this.BLswCycPS12);
 			this.Panel21.Controls.Add(this.BUJoyPS12);
-			this.Panel21.Controls.Add(this.BRswCycPS1);
+			this.Panel21.Controls.Add(this.BRswCycPS12);
 			this.Panel21.Controls.Add(this.BLJoyPS12);
 			this.Panel21.Controls.Add(this.PS12_stop);
 			this.Panel21.Controls.Add(this.BDJoyPS12);
@@ -2666,14 +2666,14 @@ namespace GardeRa
 			this.swPS12_R.TabIndex = 649;
 			this.swPS12_R.TabStop = false;
 			// 
-			// BLswCycPS1
+			// BLswCycPS12
 			// 
-			this.BLswCycPS1.AutoSize = true;
-			this.BLswCycPS1.Location = new global::System.Drawing.Point(0, 47);
-			this.BLswCycPS1.Name = "BLswCycPS1";
-			this.BLswCycPS1.Size = new global::System.Drawing.Size(27, 13);
-			this.BLswCycPS1.TabIndex = 795;
-			this.BLswCycPS1.Text = "stop";
+			this.BLswCycPS12.AutoSize = true;
+			this.BLswCycPS12.Location = new global::System.Drawing.Point(0, 47);
+			this.BLswCycPS12.Name = "BLswCycPS12";
+			this.BLswCycPS12.Size = new global::System.Drawing.Size(27, 13);
+			this.BLswCycPS12.TabIndex = 795;
+			this.BLswCycPS12.Text = "stop";
 			// 
 			// BUJoyPS12
 			// 
@@ -2684,14 +2684,14 @@ namespace GardeRa
 			this.BUJoyPS12.TabIndex = 679;
 			this.BUJoyPS12.Text = "up";
 			// 
-			// BRswCycPS1
+			// BRswCycPS12
 			// 
-			this.BRswCycPS1.AutoSize = true;
-			this.BRswCycPS1.Location = new global::System.Drawing.Point(47, 47);
-			this.BRswCycPS1.Name = "BRswCycPS1";
-			this.BRswCycPS1.Size = new global::System.Drawing.Size(22, 13);
-			this.BRswCycPS1.TabIndex = 796;
-			this.BRswCycPS1.Text = "run";
+			this.BRswCycPS12.AutoSize = true;
+			this.BRswCycPS12.Location = new global::System.Drawing.Point(47, 47);
+			this.BRswCycPS12.Name = "BRswCycPS12";
+			this.BRswCycPS12.Size = new global::System.Drawing.Size(22, 13);
+			this.BRswCycPS12.TabIndex = 796;
+			this.BRswCycPS12.Text = "run";
 			// 
 			// BLJoyPS12
 			// 

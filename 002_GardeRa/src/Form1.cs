@@ -2019,19 +2019,15 @@ namespace GardeRa
 		}
 		private global::System.Windows.Forms.PictureBox _swPS12_R;
 
-		/// <summary>
-		/// The label names end in PS1, not PS12, unlike the picture boxes for the same switch.
-		/// Search for both spellings when changing this station.
-		/// </summary>
-		internal virtual global::System.Windows.Forms.Label BLswCycPS1
+		internal virtual global::System.Windows.Forms.Label BLswCycPS12
 		{
-			get { return _BLswCycPS1; }
+			get { return _BLswCycPS12; }
 			set
 			{
-				_BLswCycPS1 = value;
+				_BLswCycPS12 = value;
 			}
 		}
-		private global::System.Windows.Forms.Label _BLswCycPS1;
+		private global::System.Windows.Forms.Label _BLswCycPS12;
 
 		internal virtual global::System.Windows.Forms.Label BUJoyPS12
 		{
@@ -2043,15 +2039,15 @@ namespace GardeRa
 		}
 		private global::System.Windows.Forms.Label _BUJoyPS12;
 
-		internal virtual global::System.Windows.Forms.Label BRswCycPS1
+		internal virtual global::System.Windows.Forms.Label BRswCycPS12
 		{
-			get { return _BRswCycPS1; }
+			get { return _BRswCycPS12; }
 			set
 			{
-				_BRswCycPS1 = value;
+				_BRswCycPS12 = value;
 			}
 		}
-		private global::System.Windows.Forms.Label _BRswCycPS1;
+		private global::System.Windows.Forms.Label _BRswCycPS12;
 
 		internal virtual global::System.Windows.Forms.Label BLJoyPS12
 		{
