@@ -1973,10 +1973,6 @@ namespace GardeRa
 		}
 		private global::System.Windows.Forms.PictureBox _swPS12_L;
 
-		/// <summary>
-		/// The Cyc PS12 picture boxes are declared among the PS12 switch position boxes. Their
-		/// order in this file is only declaration order.
-		/// </summary>
 		internal virtual global::System.Windows.Forms.PictureBox swCycPS12_R
 		{
 			get { return _swCycPS12_R; }
@@ -2268,9 +2264,6 @@ namespace GardeRa
 		}
 		private global::System.Windows.Forms.PictureBox _swSB34_L;
 
-		/// <summary>
-		/// In the same way, the Cyc SB34 boxes are declared among the SB34 position boxes.
-		/// </summary>
 		internal virtual global::System.Windows.Forms.PictureBox swCycSB34_R
 		{
 			get { return _swCycSB34_R; }
@@ -2633,7 +2626,7 @@ namespace GardeRa
 		private global::System.Windows.Forms.Label _BCswSIC;
 
 		/// <summary>
-		/// Timer1 is the only member in this part whose setter wires an event, so the whole panel's
+		/// Timer1 is the only member of the form whose setter wires an event, so the whole panel's
 		/// periodic work depends on this property being assigned through the setter rather than
 		/// through the backing field.
 		/// </summary>
@@ -2645,16 +2638,12 @@ namespace GardeRa
 			// twice does not leave two subscriptions that would run the handler twice per tick.
 			set
 			{
-				// The old timer is null on the first assignment, so it is only unsubscribed when
-				// one was already set.
 				if (_Timer1 != null)
 				{
 					_Timer1.Tick -= Timer1_Tick;
 				}
 
 				_Timer1 = value;
-				// Assigning null leaves no timer wired, so Timer1_Tick stops firing until a new
-				// timer is assigned.
 				if (_Timer1 != null)
 				{
 					_Timer1.Tick += Timer1_Tick;
@@ -3047,9 +3036,6 @@ namespace GardeRa
 		private bool Wa;
 		private bool Dw;
 		private bool Up;
-		/// <summary>
-		/// It starts false, as every bool field does, until other code sets it.
-		/// </summary>
 		private bool ConnectionSim;
 
 		private global::System.Windows.Forms.PictureBox[][] PositionSets;
