@@ -7,7 +7,7 @@ Module Variables
     ''' <summary>
     ''' Holds 1001 bytes, indices 0 through 1000.
     ''' </summary>
-    Public buf As Byte() = New [Byte](1000) {}
+    Public buf As Byte() = New Byte(1000) {}
 
     ''' <summary>
     ''' Default bus addresses, rack and slot.
@@ -17,5 +17,5 @@ Module Variables
     Public slot As Integer = 2
     Public plcMPI As Integer = 2
     Public Connection As Boolean = False
-    Public IP As [String] = "192.168.1.100"
+    Public IP As String = "192.168.1.100"
 End Module
