@@ -4,8 +4,8 @@ Module Module1
 
     'Set bit (0-7) in byte to 1
     Function SetBit(ByVal InByte As Byte, ByVal Bit As Byte) As Byte
-        ' Bit above 7 gives a value over 255, which overflows the Byte result. Example: SetBit(5,
-        ' 1) returns 7.
+        ' Bit above 7 gives a value over 255, which overflows the Byte result.
+        ' Example: SetBit(5, 1) returns 7.
         Return InByte Or Math.Pow(2, Bit)
     End Function
 
